@@ -1,0 +1,64 @@
+Partial Class ExLaserForm
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Advan_Command5 As System.Windows.Forms.Button
+    Public WithEvents Advan_Command6 As System.Windows.Forms.Button
+    Public WithEvents Advan_Command8 As System.Windows.Forms.Button
+    Public WithEvents Advan_Command10 As System.Windows.Forms.Button
+    Public WithEvents Advan_Shape2 As System.Windows.Forms.Label
+    Friend WithEvents Main_Frame12 As System.Windows.Forms.GroupBox
+    Public WithEvents Main_CmdMvSet As System.Windows.Forms.Button
+    Public WithEvents Main_CmdMvSave As System.Windows.Forms.Button
+    Public WithEvents Main_CmdMvDn As System.Windows.Forms.Button
+    Public WithEvents Main_CmdMvUp As System.Windows.Forms.Button
+    Public WithEvents Main_TextCtrlV As System.Windows.Forms.TextBox
+    Public WithEvents Main_LabelCtrlV As System.Windows.Forms.Label
+    Public WithEvents Main_Text24V As System.Windows.Forms.TextBox
+    Public WithEvents Main_TextRPM As System.Windows.Forms.TextBox
+    Public WithEvents Main_LabelRPM As System.Windows.Forms.Label
+    Public WithEvents Main_Label24V As System.Windows.Forms.Label
+    Public WithEvents Advan_Command9 As System.Windows.Forms.Button
+    Public WithEvents Advan_Command7 As System.Windows.Forms.Button
+    Friend WithEvents Menu48_EnhancedTest As System.Windows.Forms.MenuItem
+    Friend WithEvents Main_Slider2 As System.Windows.Forms.TrackBar
+    Friend WithEvents Menu49_EnhancedMode As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu410_SleepMode As System.Windows.Forms.MenuItem
+    Public WithEvents Main_Label46 As System.Windows.Forms.Label
+    Public WithEvents Advan_Text5 As System.Windows.Forms.TextBox
+    Public WithEvents Advan_CmdMvDn As System.Windows.Forms.Button
+    Public WithEvents Advan_CmdMvUp As System.Windows.Forms.Button
+    Public WithEvents Advan_TextCtrlV As System.Windows.Forms.TextBox
+    Public WithEvents Advan_LabelCtrlV As System.Windows.Forms.Label
+    Public WithEvents Main_Text35 As System.Windows.Forms.TextBox
+    Friend WithEvents EventCounterCtrl2 As Automation.BDaq.EventCounterCtrl
+    Public WithEvents Setup_Frame2 As System.Windows.Forms.GroupBox
+    Public WithEvents Setup_Text4 As System.Windows.Forms.TextBox
+    Public WithEvents Setup_Command3 As System.Windows.Forms.Button
+    Public WithEvents Setup_Text2 As System.Windows.Forms.TextBox
+    Public WithEvents Setup_Label6 As System.Windows.Forms.Label
+    Public WithEvents Setup_Label5 As System.Windows.Forms.Label
+    Public WithEvents Setup_Frame1 As System.Windows.Forms.GroupBox
+    Public WithEvents Setup_Text3 As System.Windows.Forms.TextBox
+    Public WithEvents Setup_Command2 As System.Windows.Forms.Button
+    Public WithEvents Setup_Text1 As System.Windows.Forms.TextBox
+    Public WithEvents Setup_Label4 As System.Windows.Forms.Label
+    Public WithEvents Setup_Label3 As System.Windows.Forms.Label
+    Public WithEvents Advan_Shape12 As System.Windows.Forms.Label
+    Public WithEvents Advan_Shape13 As System.Windows.Forms.Label
+    Friend WithEvents Menu410_05min As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu410_10min As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu410_20min As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu410_30min As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu410_1hour As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu410_2hour As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu410_Never As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu410_Bar As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu410_Custom As System.Windows.Forms.MenuItem
+    Public WithEvents Main_CmdSleep As System.Windows.Forms.Button
+    Friend WithEvents Menu411_PressGauge As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu411_PressOld As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu411_PressNew As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu45_15min As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu45_30min As System.Windows.Forms.MenuItem
+
+End Class
