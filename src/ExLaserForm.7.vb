@@ -402,6 +402,9 @@ Partial Public Class ExLaserForm
     Public Sub LaserStart()
 
     End Sub
+
+    Public Sub LaserRun()
+    End Sub
     ''' <summary>
     ''' Clearing LaserRunning ends the loop in LaserRunExt, which then shows no LaserMsg of its own.
     ''' </summary>
