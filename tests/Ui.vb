@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Threading
 Imports Automation.BDaq
 
-' Runs the real form on the stand-in card, on one UI thread for all tests, in a fresh working
+' Runs the real form on the stand-in card, in a child process for each test, in a fresh working
 ' folder holding the program's data files and the stand-in's settings.
 Public Module Ui
     Public InChild As Boolean
