@@ -19,6 +19,7 @@ Partial Public Class ExLaserForm
         If Advan_Shape2.Visible Then AdvanBlower(0)
         If Timer7.Enabled Then AdvanBlowerStop()
         If Advan_Shape14.Visible Then AdvanFans(0)
+        If ValveState <> 0 Then AdvanValves(0, Nothing)
         CurTabIndex = 0
         TabControl1.SelectedIndex = 0
     End Sub

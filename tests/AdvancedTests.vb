@@ -1,10 +1,10 @@
 ' Advanced screen, part 1: tests, enable, heater or thyratron, fans, blower tests, units, navigation.
 Public Class AdvancedTests
-    Private Shared Function Port(ByVal n As Integer) As Integer
+    Friend Shared Function Port(ByVal n As Integer) As Integer
         Return Convert.ToInt32(CType(Ui.Field("m_portHex"), Label())(n).Text, 16)
     End Function
 
-    Private Shared Function Advanced(ByVal ParamArray settings() As String) As ExLaserForm
+    Friend Shared Function Advanced(ByVal ParamArray settings() As String) As ExLaserForm
         Dim f = Ui.Start(Ui.NewFolder(settings))
         f.Main_Cmd8Advan.PerformClick()
         Ui.Pump(200)
