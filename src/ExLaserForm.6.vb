@@ -338,6 +338,7 @@ Partial Public Class ExLaserForm
             ' pass is the one that is kept.
             Pressure = PressMes() 'read again because the first reading helps set the gain on the instant ai card
             Temperature = TempMes()
+            TM_SysCheck(Date.Now)
         End If
         CurTabIndex = 0
         TabControl1.SelectedIndex = 0

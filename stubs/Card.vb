@@ -48,7 +48,7 @@ Namespace Automation.BDaq
                 ' Defaults: a healthy idle laser on one PCI-1711.
                 File.WriteAllText(SettingsFile, String.Join(Environment.NewLine, {
                     "; Stand-in card (stubs/): edit and save while the program runs",
-                    "Cards=PCI-1711", "Enhanced=1",
+                    "Cards=PCI-1711", "Enhanced=0",
                     "AI0=4.8", "AI3=3.2", "AI4=2.5", "AI8=4.0", "AI5=0",
                     "PowerSupply=1", "Interlock=1", "ExtTrigger=0",
                     "FillRate=0.5", "PumpRate=0.5", "FilamentStandby=2.4",

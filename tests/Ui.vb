@@ -34,7 +34,7 @@ Public Module Ui
         For Each name In {"Typedata", "Paramdata", "Counter", "Industrial", "ExLaser.ini", "Uncalib"}
             File.Copy(Path.Combine(here, name), Path.Combine(dir, name))
         Next
-        Dim lines As New List(Of String) From {"Cards=PCI-1711", "Enhanced=1", "AI0=4.8", "AI3=3.2", "AI4=2.5", "AI8=4.0",
+        Dim lines As New List(Of String) From {"Cards=PCI-1711", "Enhanced=0", "AI0=4.8", "AI3=3.2", "AI4=2.5", "AI8=4.0",
             "PowerSupply=1", "Interlock=1", "ExtTrigger=0", "FillRate=2", "PumpRate=2", "FilamentStandby=2.4",
             "EnergyPerVolt=1", "TurnsPerVolt=16", "TurnsPerStep=15"}
         For Each s In settings
