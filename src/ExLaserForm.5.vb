@@ -137,7 +137,7 @@ Partial Public Class ExLaserForm
 
         While Pressure > mPress                         ' while pressure is higher than set point
             deltaTime = Date.Now.Subtract(start).TotalSeconds
-            Refil_Text7.Text = (PartialPumpTime - CInt(deltaTime))    ' display the time left to pump out
+            Refil_Text7.Text = (PumpTime - CInt(deltaTime))    ' display the time left to pump out
 
             If deltaTime > testTime1 Then
                 ' Mirror of the fill test: the pressure must fall by at least FillChange in each
@@ -149,7 +149,7 @@ Partial Public Class ExLaserForm
                 End If
                 testTime1 += testTime
                 psense = Pressure
-            ElseIf deltaTime > PartialPumpTime Then
+            ElseIf deltaTime > PumpTime Then
                 ValveSet(0)                                             ' closed pump out line June 2010
                 LaserMsg = ("THE LASER DID NOT REACH " & mPress & " TORR IN THE TIME ALLOWED, PUMP OUT CANCELLED")
                 Return 3
