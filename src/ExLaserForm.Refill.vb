@@ -57,6 +57,7 @@ Partial Public Class ExLaserForm
         ' Timer3 keeps running and holds the helium between 850 and 950 torr while
         ' FINISH OPTICS SERVICE is enabled.
         Refil_Text2.Text = "OPTICS SERVICE, HELIUM HOLD"
+        RefillTimeShown(False)
         Refil_Text2.BackColor = Color.Cyan
         Refil_Command6.Enabled = True
     End Sub
@@ -84,15 +85,15 @@ Partial Public Class ExLaserForm
     '   Timer3 updates the refill screen while Timer1 is stopped.
     '===================================================================================
     Private Sub RefillBusy(ByVal busy As Boolean)
+        ' The fill commands come back only where they were unlocked.
+        Dim fill As Boolean = Not busy And Not Refil_Label5.Visible
         Refil_Command1.Enabled = Not busy
-        Refil_Command2.Enabled = Not busy
-        Refil_Command3.Enabled = Not busy
-        Refil_Command4.Enabled = Not busy
+        Refil_Command2.Enabled = fill
+        Refil_Command3.Enabled = fill
+        Refil_Command4.Enabled = fill
         Refil_Command5.Enabled = Not busy
-        Refil_Command7.Enabled = Not busy
-        Refil_Text7.Visible = busy
-        Refil_Label4.Visible = busy
-        Refil_Shape1.Visible = busy
+        Refil_Command7.Enabled = fill
+        RefillTimeShown(busy)
         If busy Then
             Timer1.Stop()
             Timer3.Start()
@@ -100,6 +101,12 @@ Partial Public Class ExLaserForm
             Timer3.Stop()
             Timer1.Start()
         End If
+    End Sub
+
+    Private Sub RefillTimeShown(ByVal shown As Boolean)
+        Refil_Text7.Visible = shown
+        Refil_Label4.Visible = shown
+        Refil_Shape1.Visible = shown
     End Sub
 
     ' Total pump out to 20 torr; False with LaserMsg shown on failure.

@@ -68,9 +68,11 @@ Public Class RefillTests
                End Sub)
     End Sub
 
+    ' Started from the locked screen, the service leaves the fill commands locked.
     <Fact> Public Sub OpticsServiceHoldsHeliumThenRefills()
         Ui.Run(Sub()
-                   Dim f = Open("FillRate=20", "PumpRate=20")
+                   Dim f = Ui.Start(Ui.NewFolder("FillRate=20", "PumpRate=20"))
+                   f.Main_Cmd5Refill.PerformClick()
                    Ui.Answer("OK")
                    f.Refil_Command5.PerformClick()
                    Assert.True(f.Refil_Command6.Enabled And f.Timer3.Enabled)
@@ -80,8 +82,9 @@ Public Class RefillTests
                    Assert.InRange(f.Pressure, 850, 1000)
                    f.Refil_Command6.PerformClick()
                    Assert.InRange(f.Pressure, f.FillPress, f.FillPress + 300)
-                   Assert.False(f.Refil_Command6.Enabled)
-                   AssertRestored(f)
+                   Assert.False(f.Refil_Command6.Enabled Or f.Refil_Command4.Enabled)
+                   Assert.True(f.Refil_Command1.Enabled And f.Refil_Command5.Enabled And f.Timer1.Enabled)
+                   Assert.False(f.Timer3.Enabled)
                End Sub)
     End Sub
 
