@@ -323,6 +323,7 @@ Partial Public Class ExLaserForm
             End If 'Main_Text44.Visible
             HiVoltMes()
             Main_Text2.Text = CStr(0)
+            If EvEventMode Then RaiseEvent EvMeasurements(Pressure, Temperature, HiVoltMes())
         End If
     End Sub
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick

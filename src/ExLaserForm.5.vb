@@ -424,7 +424,7 @@ Line1:
             ' On a 1712 the counter is always read as the final pulse count. On a 1711 it is read
             ' only when the counter menu is checked and the counter is running.
             CurCounterValue = EventCounterCtrl1.Value                   ' Read the 1712 Event Counter, Stop the running counter
-            PulseNum = CurCounterValue                                  ' Set final pulse counter
+            PulseNum = PulseNum1 + CurCounterValue                      ' Set final pulse counter
             Main_Text5.Text = PulseNum.ToString                         ' Set final pulse counter on display
             ECisRunning = False                                         ' Inform Timer time is halted
             EventCounterCtrl1.Enabled = False                           ' Tell Timer1, the Event Counter is not active
@@ -433,7 +433,7 @@ Line1:
             StopTime = Date.Now
             If ECisRunning Then
                 CurCounterValue = EventCounterCtrl1.Value               ' Read the 1711 Counter
-                PulseNum = CurCounterValue                              ' Set final pulse counter
+                PulseNum = PulseNum1 + CurCounterValue                  ' Set final pulse counter
                 Main_Text5.Text = PulseNum.ToString                     ' Set final pulse counter on display
                 ECisRunning = False                                     ' Inform Timer time is halted
                 EventCounterCtrl1.Enabled = False                       ' Tell Timer1, the Event Counter is not active

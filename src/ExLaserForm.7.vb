@@ -12,6 +12,14 @@ Partial Public Class ExLaserForm
             LaserRun()
             Exit Sub
         End If
+        RunLaser()
+    End Sub
+
+    ''' <summary>
+    ''' The run of either trigger: LaserRunExt starts it for the external trigger, LaserRun for the
+    ''' internal one (pulses from the card's pulse generator at RepRate).
+    ''' </summary>
+    Private Sub RunLaser()
 
         'check mode parameters to be safe
         'must have a maximum number of pulses
@@ -20,7 +28,7 @@ Partial Public Class ExLaserForm
             Exit Sub
         End If
         'don't let it go over 60 Hz if can't tolerate that or over 50 Hz in any case (laser spec)
-        If ExtRepRate > RepRateMax + 10 Then 'if set to 55 or 60
+        If ExtRepRate > RepRateMax + 10 Or (Not ExtTrigger And RepRate > RepRateMax) Then 'if set to 55 or 60
             Beep()
             MsgBox("REPETITION RATE TOO HIGH CANNOT START", MsgBoxStyle.Exclamation, "OVER REPETITION RATE")
             Exit Sub
@@ -117,7 +125,7 @@ Partial Public Class ExLaserForm
 
         CountFlag = 0 'initialize counter
         EnableLaser(1)
-        StartEventCounter()
+        StartCounting()
         Start0 = Date.Now 'starting time
         Timer6.Start() 'start timer for processing
         iSample = 0 'initialize sample counter
@@ -148,10 +156,12 @@ Partial Public Class ExLaserForm
             If ECisRunning Then
                 StopTime = Date.Now
                 CurCounterValue = Me.EventCounterCtrl1.Value
-                ' PulseNum advances only while ECisRunning; otherwise MaxNum cannot end the loop.
-                PulseNum = CurCounterValue
+                ' With the external trigger PulseNum advances only while ECisRunning; otherwise
+                ' MaxNum cannot end the loop. PulseNum1 holds the count before a pause.
+                PulseNum = PulseNum1 + CurCounterValue
                 Main_Text5.Text = PulseNum.ToString
             End If
+            If Not ExtTrigger Then CountPulses()
             If EnergyMes() > 0 Then
                 Main_Text1.Text = Format(Energy, "#0.0")
                 Main_Text19.Text = Format(Sigma, "#0.00")
@@ -229,8 +239,8 @@ Partial Public Class ExLaserForm
                 RaiseEvent EvLaserRunning(Energy, PulseNum)
             End If
 
-            ' The slow measurements below run only when RepRateMes1 returns true.
-            If RepRateMes1() Then
+            ' The slow measurements below run only when RateMes returns true.
+            If RateMes() Then
                 If EvEventMode Then
                     RaiseEvent EvRepRate(ExtRepRate)
                 End If
@@ -370,6 +380,7 @@ Partial Public Class ExLaserForm
         Main_Text2.Text = Format(HiVoltMes(), "#0.00")
 
         Main_ProgressBar1.Hide()
+        Main_Frame3.Hide()
         'can reactivate all commands
         Main_Cmd15SetExTrig.Enabled = True
         Main_Cmd14StartExt.Enabled = True
@@ -400,13 +411,18 @@ Partial Public Class ExLaserForm
     End Sub
 
     Public Sub LaserStart()
-
+        ExtTrigger = False
+        LaserRun()
     End Sub
 
+    ''' <summary>
+    ''' The internal-trigger run.
+    ''' </summary>
     Public Sub LaserRun()
+        RunLaser()
     End Sub
     ''' <summary>
-    ''' Clearing LaserRunning ends the loop in LaserRunExt, which then shows no LaserMsg of its own.
+    ''' Clearing LaserRunning ends the loop in RunLaser, which then shows no LaserMsg of its own.
     ''' </summary>
     Public Sub LaserStop()
         Main_Text8.Text = "Operation Halted"
@@ -478,7 +494,7 @@ Partial Public Class ExLaserForm
 
     Public Function MotorMes() As Boolean
         ' Status bit 4 is blower on status
-
+        MotorMes = (Status() And 16) = 16
     End Function
 
     ''' <summary>
