@@ -395,6 +395,7 @@ Partial Public Class ExLaserForm
 
     Private Sub Menu43_LowCPU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu43_LowCPU.Click
         Menu43_LowCPU.Checked = Not (Menu43_LowCPU.Checked)
+        SaveCPU = Menu43_LowCPU.Checked
     End Sub
 
     Private Sub Menu44_1711CT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu44_1711CT.Click

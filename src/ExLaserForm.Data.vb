@@ -55,6 +55,7 @@ Partial Public Class ExLaserForm
         VminMotor = Limits("VminMotor")
         StandbyInterval = Limits("StandbyInterval")
         BlowerTimeout = Limits("BlowerTimeout")
+        MenuChecksSet()
 
         Pair = My.Computer.FileSystem.ReadAllText("Uncalib").Split(",")
         EcalFactorUncal = CSng(Pair(0))
