@@ -533,21 +533,13 @@ Partial Public Class ExLaserForm
     Private Sub Calib_Command2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calib_Command2.Click
         ' The calibration buttons are disabled while the calibration runs and re-enabled after it
         ' returns.
-        Calib_Command3.Enabled = False
-        Calib_Command5.Enabled = False
-        Calib_Command6.Enabled = False
-        Calib_Command7.Enabled = False
-        Calib_Command8.Enabled = False
+        Calib_CommandsEnable(False)
 
         Calib_Auto(CInt(Calib_Text14.Text))
         Calib_Text2_0.Text = ""
         Calib_Text2_0.Focus()
 
-        Calib_Command3.Enabled = True
-        Calib_Command5.Enabled = True
-        Calib_Command6.Enabled = True
-        Calib_Command7.Enabled = True
-        Calib_Command8.Enabled = True
+        Calib_CommandsEnable(True)
     End Sub
     Private Sub Calib_Command3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calib_Command3.Click
         Calibration()
@@ -562,36 +554,10 @@ Partial Public Class ExLaserForm
         End If
     End Sub
     Private Sub Calib_Command5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calib_Command5.Click
-        Calib_Command3.Enabled = False
-        Calib_Command5.Enabled = False
-        Calib_Command6.Enabled = False
-        Calib_Command7.Enabled = False
-        Calib_Command8.Enabled = False
-
-        Calib_Energy(CSng(Calib_Text10.Text), CInt(Calib_Text14.Text), Calib_Text1_0)
-        Calib_Text2_0.Text = ""
-        Calib_Text2_0.Focus()
-
-        Calib_Command3.Enabled = True
-        Calib_Command5.Enabled = True
-        Calib_Command6.Enabled = True
-        Calib_Command7.Enabled = True
-        Calib_Command8.Enabled = True
+        Calib_Run(Calib_Text10, Calib_Text1_0, Calib_Text2_0)
     End Sub
     Private Sub Calib_Command6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calib_Command6.Click
-        Calib_Command3.Enabled = False
-        Calib_Command5.Enabled = False
-        Calib_Command6.Enabled = False
-        Calib_Command7.Enabled = False
-        Calib_Command8.Enabled = False
-        Calib_Energy(CSng(Calib_Text11.Text), CInt(Calib_Text14.Text), Calib_Text1_1)
-        Calib_Text2_1.Text = ""
-        Calib_Text2_1.Focus()
-        Calib_Command3.Enabled = True
-        Calib_Command5.Enabled = True
-        Calib_Command6.Enabled = True
-        Calib_Command7.Enabled = True
-        Calib_Command8.Enabled = True
+        Calib_Run(Calib_Text11, Calib_Text1_1, Calib_Text2_1)
     End Sub
 
 #End Region
