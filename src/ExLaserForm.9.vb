@@ -122,6 +122,7 @@ Partial Public Class ExLaserForm
         Advan_Frame12.Visible = TM_Sys
         Advan_Frame3.Visible = Not (TM_Sys)
         Main_Frame12.Visible = (Main_Frame10.Visible And TM_Sys)
+        Menu410_SleepMode.Visible = TM_Sys
     End Function
 
     ''' <summary>

@@ -21,6 +21,15 @@ Partial Public Class ExLaserForm
         Calib_Text9.Text = EoffSet
     End Sub
 
+    ' Change: the factor and offset typed in their boxes are used, and Save is enabled.
+    Private Sub Calib_Command10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calib_Command10.Click
+        If IsNumeric(Calib_Text0.Text) And IsNumeric(Calib_Text9.Text) Then
+            EcalFactor = CSng(Calib_Text0.Text)
+            EoffSet = CSng(Calib_Text9.Text)
+            Calib_Command4.Enabled = True
+        End If
+    End Sub
+
     ''' <summary>
     ''' One Run button of a calibration row: the energy at the row's high voltage goes to its
     ''' energy box and the cursor to its meter box, empty for the reading.

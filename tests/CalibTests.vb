@@ -38,10 +38,12 @@ Public Class CalibTests
                    Assert.Equal({"8", "-2"}, Boxes(f, "Calib_Text0 Calib_Text9"))
                    f.Calib_Command9.PerformClick()
                    Assert.Equal({"4", "-2"}, Boxes(f, "Calib_Text0 Calib_Text9"))
-                   ' Save is disabled from the start (only the handler-less Change could enable it).
+                   Assert.False(f.Calib_Command4.Enabled)
+                   f.Calib_Text0.Text = "5"
+                   f.Calib_Command10.PerformClick()
                    Ui.Answer("Yes")
-                   Ui.Fire(f.Calib_Command4, "Click")
-                   Assert.EndsWith(",4,-2", File.ReadAllText("Paramdata"))
+                   f.Calib_Command4.PerformClick()
+                   Assert.EndsWith(",5,-2", File.ReadAllText("Paramdata"))
                    f.Calib_Command1.PerformClick()
                    Assert.Equal(0, f.TabControl1.SelectedIndex)
                End Sub)

@@ -13,11 +13,9 @@ Public Class MainTests
         Return f
     End Function
 
-    ' The same on an enhanced system (Enhanced Test probes the filament in standby).
+    ' The same on an enhanced system, which the start finds by the filament in standby.
     Private Shared Function Enhanced() As ExLaserForm
-        Dim f = Ready(0)
-        f.Menu48_EnhancedTest.PerformClick()
-        Return f
+        Return Ready(0, "Enhanced=1")
     End Function
 
     ' Calls step every 100 ms while a run holds the test's thread, until it returns True.

@@ -67,9 +67,8 @@ Public Class MenuTests
 
     <Fact> Public Sub SleepTimingRestartsTheCountdownAndNeverStopsIt()
         Ui.Run(Sub()
-                   Dim f = Ui.Start(Ui.NewFolder())
-                   f.Menu48_EnhancedTest.PerformClick()
-                   Assert.True(f.TM_Sys)
+                   Dim f = Ui.Start(Ui.NewFolder("Enhanced=1"))
+                   Assert.True(f.TM_Sys And f.Menu410_SleepMode.Visible)
                    Assert.True(f.Menu410_10min.Checked)
                    Ui.WarmUp()
                    f.Menu410_05min.PerformClick()
