@@ -44,6 +44,8 @@ Partial Public Class ExLaserForm
             PulseNum = PulseNum1 + CLng(RepRate * Date.Now.Subtract(CountTime).TotalSeconds)
             Main_Text5.Text = PulseNum.ToString
         End If
+        ' The generator stops on the count that ends the run, so no pulse follows the maximum.
+        If PulseNum >= MaxNum Then Pulse(0)
     End Sub
 
     ' True once a second with a new rate in ExtRepRate; without a counter the rate is the one
