@@ -1,8 +1,6 @@
 ' Stand-in for the card maker's Automation.BDaq library (stubs/): a simulated PCI-1711/1712
 ' card. Its cards and starting inputs come from CardSim.ini in the working directory; the
 ' inputs then follow what the program writes to the outputs.
-Imports System.Globalization
-
 Namespace Automation.BDaq
 
     Public Class SimCard

@@ -1,7 +1,5 @@
 ' Stand-in for the card maker's Automation.BDaq library (stubs/): the card controls the form
 ' holds, working on the simulated card in Card.vb.
-Imports System.ComponentModel
-
 Namespace Automation.BDaq
 
     Public Enum ErrorCode

@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
 Imports Automation.BDaq
 
 ' Runs the real form on the stand-in card, in a child process for each test, in a fresh working
@@ -67,7 +65,7 @@ Public Module Ui
         Dim sw = Stopwatch.StartNew()
         While sw.ElapsedMilliseconds < ms
             Application.DoEvents()
-            Thread.Sleep(5)
+            System.Threading.Thread.Sleep(5)
         End While
     End Sub
 
@@ -77,7 +75,7 @@ Public Module Ui
         While Not cond()
             If sw.Elapsed.TotalSeconds > seconds Then Throw New TimeoutException("Waited for: " & what)
             Application.DoEvents()
-            Thread.Sleep(5)
+            System.Threading.Thread.Sleep(5)
         End While
     End Sub
 
