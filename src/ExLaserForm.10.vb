@@ -216,7 +216,8 @@ Partial Public Class ExLaserForm
                 End If
             End If
             'Repetition rate update
-            If Not TimerPulseCtrl1.Enabled Or PCICard = 1712 Then RepRateMes()
+            ' Not while Measure Rep Rate reads the counter in Timer4.
+            If (Not TimerPulseCtrl1.Enabled Or PCICard = 1712) And TestMsg2 = "" Then RepRateMes()
             ' Thyratron sequence: −1/0 starts warm-up (2). State 2 counts down ThyTime seconds and
             ' then sets 1. State 1 goes to ready (3), enables the start buttons and schedules
             ' standby. Clicking Main_Text14 sets 1, which skips the rest of the countdown on the

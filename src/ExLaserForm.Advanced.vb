@@ -18,7 +18,7 @@ Partial Public Class ExLaserForm
         TestMsg2 = ""
         If Advan_Shape2.Visible Then AdvanBlower(0)
         If Timer7.Enabled Then AdvanBlowerStop()
-        If Advan_Shape14.Visible Then AdvanFans(0)
+        Advan_Shape14.Hide()                ' the thermostat takes the fans back
         If ValveState <> 0 Then AdvanValves(0, Nothing)
         CurTabIndex = 0
         TabControl1.SelectedIndex = 0
@@ -99,6 +99,7 @@ Partial Public Class ExLaserForm
 
     Private Sub AdvanTriggerOff()
         Pulse(0)
+        If ChargeModeOld <> ChargeMode Then Immediate(ChargeMode)  ' ends Internal DC's mode
         TestMsg2 = ""
         Advan_Shape1.Hide()
     End Sub
@@ -134,11 +135,12 @@ Partial Public Class ExLaserForm
     End Sub
 
     '===================================================================================
-    '   Cooling fans; Timer1 does not switch the fans on while Advan_Shape14 shows.
+    '   Cooling fans; Advan_Shape14 shows while the test holds them, and Timer1 does not
+    '   switch them on then.
     '===================================================================================
     Private Sub AdvanFans(ByVal Fanmode As Integer)
         Fan(Fanmode)
-        Advan_Shape14.Visible = (Fanmode = 1)
+        Advan_Shape14.Show()
     End Sub
 
     Private Sub Advan_Command37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Advan_Command37.Click

@@ -26,11 +26,14 @@ Public Class AdvancedTests
                End Sub)
     End Sub
 
-    <Fact> Public Sub MeasureRepRateShowsTheExternalRate()
+    ' Timer1 ticks during the measurement, here twice a second, leave the counter to Timer4.
+    <Fact> Public Sub MeasureRepRateShowsTheExternalRateEachSecond()
         Ui.Run(Sub()
-                   Dim f = Advanced("ExtTrigger=10")
+                   Dim f = Advanced("Cards=PCI-1712", "ExtTrigger=10")
                    f.Advan_Command49.PerformClick()
-                   Ui.Until(Function() Math.Abs(Val(f.Advan_Text10.Text) - 10) < 1.5, 10, "about 10 Hz")
+                   ShowsRate(f, 10)
+                   Ui.Card("ExtTrigger", "25")
+                   ShowsRate(f, 25)
                    Assert.True(f.Advan_Shape1.Visible)
                    f.Advan_Command32.PerformClick()
                    Assert.Equal("", Ui.Field("TestMsg2"))
@@ -38,6 +41,16 @@ Public Class AdvancedTests
                End Sub)
     End Sub
 
+    Private Shared Sub ShowsRate(ByVal f As ExLaserForm, ByVal rate As Double)
+        Dim sw = Stopwatch.StartNew()
+        While Math.Abs(Val(f.Advan_Text10.Text) - rate) > 1.5
+            If sw.Elapsed.TotalSeconds > 3 Then Throw New TimeoutException("No rate near " & rate & ": " & f.Advan_Text10.Text)
+            Ui.Call("Timer1_Tick", Nothing, EventArgs.Empty)
+            Ui.Pump(500)
+        End While
+    End Sub
+
+    ' Off ends the DC charge mode that Internal DC set; Immediate sets it on its own.
     <Fact> Public Sub InternalDcTriggerPulsesInDcModeUntilOff()
         Ui.Run(Sub()
                    Dim f = Advanced()
@@ -46,6 +59,11 @@ Public Class AdvancedTests
                    Assert.Equal(2, Port(0) And 2)
                    f.Advan_Command32.PerformClick()
                    Assert.False(f.TimerPulseCtrl1.Enabled)
+                   Assert.Equal(0, Port(0) And 2)
+                   f.Advan_Command47.PerformClick()
+                   Assert.Equal(2, Port(0) And 2)
+                   f.Advan_Command48.PerformClick()
+                   Assert.Equal(0, Port(0) And 2)
                End Sub)
     End Sub
 
@@ -120,19 +138,20 @@ Public Class AdvancedTests
                End Sub)
     End Sub
 
-    <Fact> Public Sub FansAndImmediateSetTheirBits()
+    ' At 25 C, below the set 30, the thermostat would switch the fans on.
+    <Fact> Public Sub FanTestHoldsTheFansUntilReturnToMain()
         Ui.Run(Sub()
-                   Dim f = Advanced("AI4=3.0")
-                   f.Advan_Command37.PerformClick()
-                   f.Advan_Command47.PerformClick()
-                   Ui.Pump(1500)
-                   Assert.Equal(&H12, Port(0) And &H12)
-                   Assert.True(f.Advan_Shape14.Visible)
+                   Dim f = Advanced()
                    f.Advan_Command38.PerformClick()
-                   f.Advan_Command48.PerformClick()
-                   Ui.Pump(1500)
-                   Assert.Equal(0, Port(0) And &H12)
+                   Ui.Pump(2500)
+                   Assert.Equal(0, Port(0) And &H10)
+                   Assert.True(f.Advan_Shape14.Visible)
+                   f.Advan_Command37.PerformClick()
+                   Assert.Equal(&H10, Port(0) And &H10)
+                   f.Advan_Command38.PerformClick()
+                   f.Advan_Command2.PerformClick()
                    Assert.False(f.Advan_Shape14.Visible)
+                   Ui.Until(Function() (Port(0) And &H10) = &H10, 3, "the thermostat's fans on")
                End Sub)
     End Sub
 
