@@ -327,6 +327,8 @@ Partial Public Class ExLaserForm
         Main_Text36.Text = FillPress + 50
 
         Main_Option4.Select()
+        ' The mode in use, so that its handler sets the SET slider's range from the limits above.
+        If LaserMode = 0 Then Main_Option2.Checked = True Else Main_Option1.Checked = True
         ' Hardware calls run only when a card number is set. With PCICard 0, Pressure and
         ' Temperature keep their earlier values.
         If PCICard > 0 Then '0 make sure card loaded

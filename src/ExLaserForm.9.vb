@@ -123,6 +123,9 @@ Partial Public Class ExLaserForm
         Advan_Frame3.Visible = Not (TM_Sys)
         Main_Frame12.Visible = (Main_Frame10.Visible And TM_Sys)
         Menu410_SleepMode.Visible = TM_Sys
+        Main_Shape8.Visible = Not (TM_Sys)                 ' the blower speed buttons, as TM_SysSet
+        Main_Shape9.Visible = Not (TM_Sys)
+        Main_Shape10.Visible = Not (TM_Sys)
     End Function
 
     ''' <summary>

@@ -231,6 +231,7 @@ Public Class MainTests
     <Fact> Public Sub BlowerTestStepsSetsAndSaves()
         Ui.Run(Sub()
                    Dim f = Enhanced()
+                   Assert.False(f.Main_Shape8.Visible Or f.Main_Shape9.Visible Or f.Main_Shape10.Visible)
                    Ui.Fire(f.ToolStripStatusLabel2, "DoubleClick")
                    Assert.True(CType(Ui.Field("Main_Frame12"), GroupBox).Visible)
                    f.Main_CmdMvSet.PerformClick()

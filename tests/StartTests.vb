@@ -24,6 +24,35 @@ Public Class StartTests
                End Sub)
     End Sub
 
+    ' Const V is the mode in use: the SET slider takes the type's 11 to 15 kV.
+    <Fact> Public Sub StartSelectsConstVoltageWithItsLimits()
+        Ui.Run(Sub()
+                   Dim f = Ui.Start(Ui.NewFolder())
+                   Assert.True(f.Main_Option2.Checked)
+                   Assert.Equal("13.00", f.Main_Text11.Text)
+                   Assert.Equal(1100, f.Main_Slider1.Minimum)
+                   Assert.Equal(1500, f.Main_Slider1.Maximum)
+                   f.Main_Option1.PerformClick()
+                   Assert.Equal(1, f.LaserMode)
+                   f.Main_Option2.PerformClick()
+                   Assert.Equal(0, f.LaserMode)
+               End Sub)
+    End Sub
+
+    ' Standard system: each speed button sets its blower speed on port 0, bits 2 and 3.
+    <Fact> Public Sub BlowerSpeedButtonsShowAndSetTheSpeed()
+        Ui.Run(Sub()
+                   Dim f = Ui.Start(Ui.NewFolder())
+                   Dim buttons = {f.Main_Shape8, f.Main_Shape9, f.Main_Shape10}
+                   For speed = 1 To 3
+                       Assert.True(buttons(speed - 1).Visible)
+                       Ui.Fire(buttons(speed - 1), "DoubleClick")
+                       Assert.Equal(speed << 2, AdvancedTests.Port(0) And &HC)
+                   Next
+                   Assert.Equal("Blower Fast", f.Main_Label36.Text)
+               End Sub)
+    End Sub
+
     <Fact> Public Sub NoCardIsReported()
         Ui.Run(Sub()
                    Dim f = Ui.Start(Ui.NewFolder("Cards="))
