@@ -16,8 +16,8 @@ Partial Public Class ExLaserForm
     '===================================================================================
     '   Limits of the laser type from the ExLaser.ini file: a line "Key=Value" holds the
     '   default, a line "Type.Key=Value" the value for that laser type. The uncalib file
-    '   holds the uncalibrated energy factor and offset, used until Paramdata holds six
-    '   fields.
+    '   holds the uncalibrated energy factor and offset, used at the start where Paramdata
+    '   holds four fields.
     '===================================================================================
     Public Sub LaserData()
         Dim Limits As New Dictionary(Of String, Double)(StringComparer.OrdinalIgnoreCase)
@@ -60,7 +60,9 @@ Partial Public Class ExLaserForm
         Pair = My.Computer.FileSystem.ReadAllText("Uncalib").Split(",")
         EcalFactorUncal = CSng(Pair(0))
         EoffSetUncal = CSng(Pair(1))
-        If ParamdataNum = 6 Then
+        If LaserInitialized Then
+            ' Setup keeps the factor and offset in use, which a calibration may have changed.
+        ElseIf ParamdataNum = 6 Then
             EcalFactor = CSng(ParamdataString(4))
             EoffSet = CSng(ParamdataString(5))
         Else

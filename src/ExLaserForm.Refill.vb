@@ -65,7 +65,7 @@ Partial Public Class ExLaserForm
     Private Sub Refil_Command6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Refil_Command6.Click
         Refil_Command6.Enabled = False          ' ends the helium hold in Timer3
         ValveSet(0)
-        RefillPremix()
+        If RefillPumpout() Then RefillPremix()  ' the helium out first, as before every premix fill
         RefillBusy(False)
     End Sub
 

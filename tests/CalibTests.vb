@@ -65,6 +65,40 @@ Public Class CalibTests
         Assert.Equal(6, File.ReadAllText("Paramdata").Split(","c).Length)
     End Sub
 
+    ' Setup's Save and Return keeps the factor and offset just saved, whether Paramdata held
+    ' four fields at the start or six.
+    <Fact> Public Sub SavedCalibrationSurvivesSetupExitAndStart()
+        For Each params In {"30,1,1,1", "30,1,1,1,7,-3"}
+            Dim dir = Ui.NewFolder()
+            File.WriteAllText(Path.Combine(dir, "Paramdata"), params)
+            Dim output As String = Nothing
+            Assert.True(Child.RunChild("do", dir, output, "CalibTests", "SaveThenSetupThenExit") = 0, output)
+            Assert.Equal("30,1,1,1,5,-1", File.ReadAllText(Path.Combine(dir, "Paramdata")))
+            Assert.True(Child.RunChild("do", dir, output, "CalibTests", "FiveAndMinusOneInUse") = 0, output)
+        Next
+    End Sub
+
+    Public Shared Sub SaveThenSetupThenExit()
+        Dim f = Calib(Ui.Form)
+        f.Calib_Text0.Text = "5"
+        f.Calib_Text9.Text = "-1"
+        f.Calib_Command10.PerformClick()
+        Ui.Answer("Yes")
+        f.Calib_Command4.PerformClick()
+        f.Calib_Command1.PerformClick()
+        f.Menu40_Setup.PerformClick()
+        f.Setup_List1.SelectedIndex = 1
+        f.Setup_Command1.PerformClick()
+        Assert.Equal(0, f.TabControl1.SelectedIndex)
+        FiveAndMinusOneInUse()
+        f.Main_Cmd4Exit.PerformClick()
+    End Sub
+
+    Public Shared Sub FiveAndMinusOneInUse()
+        Assert.Equal(5.0F, Ui.Form.EcalFactor)
+        Assert.Equal(-1.0F, Ui.Form.EoffSet)
+    End Sub
+
     <Fact> Public Sub CalibrationStopsAtANonNumericBox()
         Ui.Run(Sub()
                    Dim f = Calib(Ui.Start(Ui.NewFolder()))

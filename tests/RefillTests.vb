@@ -68,7 +68,8 @@ Public Class RefillTests
                End Sub)
     End Sub
 
-    ' Started from the locked screen, the service leaves the fill commands locked.
+    ' Started from the locked screen, the service leaves the fill commands locked. FINISH
+    ' pumps the helium out before the premix fill; a failed pump out ends it there.
     <Fact> Public Sub OpticsServiceHoldsHeliumThenRefills()
         Ui.Run(Sub()
                    Dim f = Ui.Start(Ui.NewFolder("FillRate=20", "PumpRate=20"))
@@ -80,12 +81,29 @@ Public Class RefillTests
                    Ui.Until(Function() f.Pressure > 850, 10, "helium topped up")
                    Ui.Pump(1500)
                    Assert.InRange(f.Pressure, 850, 1000)
+                   Dim lowest = f.Pressure
+                   Dim t As New Timer With {.Interval = 20}
+                   AddHandler t.Tick, Sub() lowest = Math.Min(lowest, f.Pressure)
+                   t.Start()
+                   Ui.Answer("OK")
                    f.Refil_Command6.PerformClick()
+                   Assert.InRange(lowest, 0, 20)
+                   Assert.Equal("GAS REFILL COMPLETE", f.Refil_Text2.Text)
                    Assert.InRange(f.Pressure, f.FillPress, f.FillPress + 300)
-                   Assert.False(f.Refil_Command6.Enabled Or f.Refil_Command4.Enabled)
-                   Assert.True(f.Refil_Command1.Enabled And f.Refil_Command5.Enabled And f.Timer1.Enabled)
-                   Assert.False(f.Timer3.Enabled)
+                   AssertServiceEnded(f)
+                   Ui.Answer("OK")
+                   f.Refil_Command5.PerformClick()
+                   Ui.Card("PumpRate", "0")
+                   Ui.Answer("OK")
+                   f.Refil_Command6.PerformClick()
+                   Assert.Equal(" TOTAL PUMP OUT ERROR", Ui.Dialogs.Last())
+                   AssertServiceEnded(f)
                End Sub)
+    End Sub
+
+    Private Shared Sub AssertServiceEnded(ByVal f As ExLaserForm)
+        Assert.False(f.Refil_Command6.Enabled Or f.Refil_Command4.Enabled Or f.Timer3.Enabled)
+        Assert.True(f.Refil_Command1.Enabled And f.Refil_Command5.Enabled And f.Timer1.Enabled)
     End Sub
 
     <Fact> Public Sub PressureUnitsFollowTheChoice()
