@@ -50,6 +50,7 @@ Partial Public Class ExLaserForm
                 Main_ProgressBar4.Value = 5000
                 If Temperature > MaxTemp Then
                     LaserMsg = "LASER TEMPERATURE EXCEEDED, OPERATION CANCELLED"
+                    MsgBox(LaserMsg)
                     Exit Sub
                 End If
             ElseIf Temperature > 10 Then
@@ -623,6 +624,7 @@ Partial Public Class ExLaserForm
                 TimeRPS0 = Date.Now
                 MotorCT = EventCounterCtrl2.Value
             End If
+            MotorRpmMes = MotorRPS
         Else
             ' -1 marks an unsupported card.
             MotorRpmMes = -1
@@ -631,8 +633,8 @@ Partial Public Class ExLaserForm
     End Function
     ''' <summary>
     ''' Moving from slow to fast goes through medium with a 1 s pause. Modes 1 and 2 are not
-    ''' rewritten when unchanged. A rate above RepRateMax leaves the blower as it is and returns
-    ''' False.
+    ''' rewritten when unchanged. During a run, which goes on a little above RepRateMax, such a
+    ''' rate runs the blower fast; outside a run it leaves the blower as it is and returns False.
     ''' </summary>
     Public Function MotorSet(ByVal m_RepRate As Double) As Boolean
         If TM_Sys Then
@@ -652,7 +654,7 @@ Partial Public Class ExLaserForm
             Else
                 'same mode don't need to change
             End If
-        ElseIf m_RepRate <= RepRateMax Then
+        ElseIf m_RepRate <= RepRateMax Or LaserRunning Then
             If MotorMode = 1 Then
                 Motor(2, ChargeMode)
                 Waiting(1000)

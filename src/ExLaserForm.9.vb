@@ -77,14 +77,14 @@ Partial Public Class ExLaserForm
             Sys_sec = Date.Now.Subtract(Sys_start).TotalSeconds
             ' Shows the remaining probe time, counting down from ThyTime.
             If Main_Text14.Visible Then Main_Text14.Text = ThyTime - Sys_sec
-            Waiting(0)
+            Waiting(10)
         Loop While Sys_sec < 1
         vfil0 = FilamentVoltMes()
         ThyStandbySet(1)
         Do
             Sys_sec = Date.Now.Subtract(Sys_start).TotalSeconds
             If Main_Text14.Visible Then Main_Text14.Text = ThyTime - Sys_sec
-            Waiting(0)
+            Waiting(10)
         Loop While Sys_sec < 2
         ThyVolt = FilamentVoltMes()
         ' Enhanced only if standby lowers the filament voltage by more than 1. For example, 6.3
@@ -92,8 +92,9 @@ Partial Public Class ExLaserForm
         ' so it is False.
         TM_Sys = (vfil0 - ThyVolt) > 1
 
-        ' Restores the standby state saved at entry, before the probe toggled it.
-        ThyStandbySet(ThyStandby0)
+        ' Restores the standby state saved at entry, before the probe toggled it: the thyratron
+        ' sleeps again only if it slept (2), not while it was waking up (-1).
+        ThyStandbySet(IIf(ThyStandby0 = 2, 1, 0))
         If TM_Sys Then
             PanelText2a = " - Enhanced 2.0"
             Me.Text = " " & PanelText2 & PanelText2a
@@ -498,11 +499,11 @@ Partial Public Class ExLaserForm
 
     Private Sub Main_Cmd7MaxPulse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Main_Cmd7MaxPulse.Click
         Dim MaxNumInput As String
-        Dim MaxNumLong As Integer
+        Dim MaxNumLong As Long
         Do
             MaxNumInput = InputBox("Set Maximum Number of Pulses", "SET MAX PULSES", 100)
             If IsNumeric(MaxNumInput) Then
-                MaxNumLong = CInt(MaxNumInput)
+                MaxNumLong = CLng(MaxNumInput)
                 If MaxNumLong <= 0 Then
                     MsgBox("YOU MUST ENTER A VALID NUMBER", , "INPUT ERROR")
                 ElseIf MaxNumLong > 10000000 Then
@@ -548,8 +549,7 @@ Partial Public Class ExLaserForm
         Do
             RepRateInput = InputBox("Enter External Trigger Rate between 0.1 and " & RepRateMax, "SET EXTERNAL TRIGGER RATE", RepRate.ToString)
             If IsNumeric(RepRateInput) Then
-                ' CInt rounds, so the accepted range after rounding is 0 to RepRateMax.
-                RepRateSingle = CInt(RepRateInput)
+                RepRateSingle = CDbl(RepRateInput)
             ElseIf RepRateInput = "" Then
                 Exit Sub
             Else

@@ -108,6 +108,21 @@ Public Class AdvancedTests
                End Sub)
     End Sub
 
+    ' On a 1712 the blower's own counter gives the speed; Timer7 is stopped so the test alone reads it.
+    <Fact> Public Sub OnA1712TheBlowerSpeedComesFromItsCounter()
+        Ui.Run(Sub()
+                   Dim f = Advanced("Cards=PCI-1712")
+                   Ui.Call("TM_SysSet", True)
+                   f.Advan_Slider2.Value = 100
+                   f.Advan_CmdMvStart.PerformClick()
+                   Ui.Until(Function() Val(f.Advan_TextRPM.Text) > 1000, 10, "rpm")
+                   CType(Ui.Field("Timer7"), Timer).Stop()
+                   f.MotorRpmMes()
+                   Ui.Pump(1000)
+                   Assert.InRange(f.MotorRpmMes(), 1000, 1500)
+               End Sub)
+    End Sub
+
     <Fact> Public Sub OffsetAndFactorAskAndKeepTheOldValueOnABadAnswer()
         Ui.Run(Sub()
                    Dim f = Advanced()

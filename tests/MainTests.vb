@@ -173,6 +173,34 @@ Public Class MainTests
                End Sub)
     End Sub
 
+    ' A trigger a little above the maximum, which the run goes on with, runs the blower fast.
+    <Fact> Public Sub ExternalTriggerAboveTheMaximumRunsWithoutABox()
+        Ui.Run(Sub()
+                   Dim f = Ready(300, "ExtTrigger=65")
+                   f.RepRateMax = 60
+                   Ui.Until(Function() f.Main_Label4.Text = "External Trigger", 10, "external trigger seen")
+                   Dim fast = False
+                   During(Function()
+                              fast = fast Or f.MotorMode = 3
+                              Return False
+                          End Function)
+                   Ui.Answer(Enumerable.Repeat("Yes", 10).ToArray())
+                   f.Main_Cmd14StartExt.PerformClick()
+                   Assert.True(Val(f.Main_Text5.Text) >= 300)
+                   Assert.DoesNotContain(Ui.Dialogs, Function(d) d.Contains("Rep Rate"))
+                   Assert.True(fast)
+               End Sub)
+    End Sub
+
+    <Fact> Public Sub ExternalTriggerRangeTakesAFraction()
+        Ui.Run(Sub()
+                   Dim f = Ui.Start(Ui.NewFolder())
+                   Ui.Answer("0.3")
+                   f.Main_Cmd15SetExTrig.PerformClick()
+                   Assert.Equal(0.3, CDbl(Ui.Field("RepRate")))
+               End Sub)
+    End Sub
+
     <Fact> Public Sub SleepThenWakeUp()
         Ui.Run(Sub()
                    Dim f = Enhanced()

@@ -116,6 +116,18 @@ Public Class MenuTests
                End Sub)
     End Sub
 
+    ' Run while the thyratron sleeps, the test sets no other bit of port 0.
+    <Fact> Public Sub EnhancedModeTestWhileAsleepKeepsTheOtherBits()
+        Ui.Run(Sub()
+                   Dim f = AdvancedTests.Advanced("Enhanced=1")
+                   f.Advan_Command43.PerformClick()
+                   Assert.Equal(1, AdvancedTests.Port(0) And 1)
+                   f.Menu48_EnhancedTest.PerformClick()
+                   Assert.True(f.TM_Sys)
+                   Assert.Equal(0, AdvancedTests.Port(0) And 2)
+               End Sub)
+    End Sub
+
     <Fact> Public Sub EnhancedModeAndLowCpuFollowTheirChecks()
         Ui.Run(Sub()
                    Dim f = Ui.Start(Ui.NewFolder())
