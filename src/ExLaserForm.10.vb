@@ -476,8 +476,11 @@ Partial Public Class ExLaserForm
             ' one pixel left. The new point is then drawn in the last column, Xpixels − 1, so the
             ' plot scrolls instead of overflowing.
             If XOldValue * Xstep >= Xpixels Then
-                hBmp = CLng(PictureEV.CreateGraphics.GetHdc)
-                ii = BitBlt(CType(hBmp, IntPtr), 0, 0, CInt(Xpixels), CInt(Ypixels), CType(hBmp, IntPtr), 1, 0, CType(ShowMode, Integer))
+                Using g As Graphics = PictureEV.CreateGraphics
+                    hBmp = CLng(g.GetHdc)
+                    ii = BitBlt(CType(hBmp, IntPtr), 0, 0, CInt(Xpixels), CInt(Ypixels), CType(hBmp, IntPtr), 1, 0, CType(ShowMode, Integer))
+                    g.ReleaseHdc()
+                End Using
                 DataDisplay(E1, VoltSet, Xpixels - 1)
             Else
                 DataDisplay(E1, VoltSet, XOldValue * Xstep)

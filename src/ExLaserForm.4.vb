@@ -385,7 +385,9 @@ StopLaser:
         ' X_Value 1 starts a new sweep and wipes the old trace. Drawing through CreateGraphics is
         ' not kept, so any repaint of PictureEV also clears it.
         If X_Value = 1 Then
-            PictureEV.CreateGraphics.Clear(PictureEV.BackColor)
+            Using g As Graphics = PictureEV.CreateGraphics
+                g.Clear(PictureEV.BackColor)
+            End Using
         End If
 
         xLoc = X_Value             'Shift the X location of the dot data over for drawing
@@ -401,12 +403,16 @@ StopLaser:
             ' value of 25 gives row 150. Values at or below Min or above Max are not drawn.
             yLoc = Ypixels - Ypixels * (Y1_Value - Y1Min) / (Y1Max - Y1Min)           'Shift the Y value right to plot data above bottom line      
             ' Each point is a short horizontal segment of width Xstep, ending at the current X.
-            PictureEV.CreateGraphics.DrawLine(Pen1, CSng(xLoc - Xstep), CSng(yLoc), CSng(xLoc), CSng(yLoc))     'Draw a line at the current X, Y and precious Y, if there is data after the event go back
+            Using g As Graphics = PictureEV.CreateGraphics
+                g.DrawLine(Pen1, CSng(xLoc - Xstep), CSng(yLoc), CSng(xLoc), CSng(yLoc))     'Draw a line at the current X, Y and precious Y, if there is data after the event go back
+            End Using
         End If
 
         If (Y2_Value > Y2Min) And (Y2_Value <= Y2Max) Then
             yLoc = Ypixels - Ypixels * (Y2_Value - Y2Min) / (Y2Max - Y2Min)           'Shift the Y value right to plot data above bottom line      
-            PictureEV.CreateGraphics.DrawLine(Pen2, CSng(xLoc - Xstep), CSng(yLoc), CSng(xLoc), CSng(yLoc))     'Draw a line at the current X, Y and precious Y, if there is data after the event go back
+            Using g As Graphics = PictureEV.CreateGraphics
+                g.DrawLine(Pen2, CSng(xLoc - Xstep), CSng(yLoc), CSng(xLoc), CSng(yLoc))     'Draw a line at the current X, Y and precious Y, if there is data after the event go back
+            End Using
         End If
 
     End Sub
@@ -657,8 +663,8 @@ StopLaser:
     Private Sub FilesWrite()
 
         If Menu45_Never.Checked = True Then
-            ' Adds 2 each time this runs while Never is checked, and the sum is what gets saved.
-            EnergyMonitor = EnergyMonitor + 2
+            ' The monitor setting (0 or 1) is saved with 2 added while Never is checked.
+            EnergyMonitor = EnergyMonitor Mod 2 + 2
         End If
 
         If ParamdataNum = 6 Then

@@ -141,6 +141,9 @@ Partial Public Class ExLaserForm
 			pi = i
 			Waiting(100)
 		End While
+		g.Dispose()
+		myGraphics.Dispose()
+		myImage.Dispose()
 		My.Application.DoEvents()
 
 	End Sub
@@ -160,6 +163,7 @@ Partial Public Class ExLaserForm
 		BitBlt(pSrc, 0, 0, bmpSize.Width - 1, bmpSize.Height, pDest, 1, 0, 13369376)
 		myGraphics.ReleaseHdc(pDest)
 		g.ReleaseHdc(pSrc)
+		g.Dispose()
 		Return myImage
 	End Function
 	Public Function TestImage(ByVal sImage As System.Drawing.Image) As Bitmap
@@ -177,6 +181,8 @@ Partial Public Class ExLaserForm
 		BitBlt(pSrc, 0, 0, bmpSize.Width - 1, bmpSize.Height, pDest, 1, 0, 13369376)
 		gSys.ReleaseHdc(pDest)
 		g.ReleaseHdc(pSrc)
+		gSys.Dispose()
+		g.Dispose()
 		Return dImage
 	End Function
 	Public Function TestPicture(ByVal pic As System.Windows.Forms.PictureBox) As Bitmap
@@ -194,6 +200,8 @@ Partial Public Class ExLaserForm
 		BitBlt(pSrc, 0, 0, bmpSize.Width - 1, bmpSize.Height, pDest, 1, 0, 13369376)
 		gPic.ReleaseHdc(pDest)
 		g.ReleaseHdc(pSrc)
+		gPic.Dispose()
+		g.Dispose()
 		Return myImage
 	End Function
 
@@ -426,7 +434,7 @@ Partial Public Class ExLaserForm
 			Try
 				If ECisRunning Then
 					' StopTime and CurCounterValue are not read here. This works from the values
-					' RepRateMes last stored.
+					' the run loop of RunLaser stores just before RateMes calls this.
 					ElapsedTime = StopTime.Subtract(StartTime).TotalSeconds
 					If ElapsedTime >= 1 Then
 						' ExtRepRate1 and ExtRepRate2 keep the previous two rates, rounded to

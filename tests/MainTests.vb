@@ -230,10 +230,14 @@ Public Class MainTests
                    f.Main_EvCancel.PerformClick()
                    Assert.Equal("15", f.Main_TextY2max.Text)
                    Assert.Equal(8.0, CDbl(Ui.Field("Y1Max")))
+                   Ui.SetField("XOldValue", 340L)                  ' near the right edge, where the trace scrolls
                    f.Main_Cmd2Start.PerformClick()
-                   Assert.True(CLng(Ui.Field("XOldValue")) > 20)
+                   Assert.True(CLng(Ui.Field("XOldValue")) > 360)
                    Assert.NotNull(f.PictureEV.Image)
                    Assert.InRange(Val(f.Main_Text24.Text), 3, 7)
+                   ' A graphics left holding its device context would end the program when freed.
+                   GC.Collect()
+                   GC.WaitForPendingFinalizers()
                End Sub)
     End Sub
 

@@ -5,12 +5,15 @@ Public Class SetupTests
         list.SelectedIndex = list.Items.Cast(Of LaserType)().ToList().FindIndex(Function(t) t.Name = laser)
     End Sub
 
-    ' A gas the new type does not take locks Save and Return until a gas is chosen.
+    ' A gas the new type does not take locks Save and Return until a gas is chosen. With the
+    ' blower timeout at Never, the saves of Save and Return and of EXIT both write the monitor
+    ' setting plus 2.
     <Fact> Public Sub SavedLaserAndGasSurviveExit()
         Dim dir = Ui.NewFolder()
         Dim output As String = Nothing
         Assert.True(Child.RunChild("do", dir, output, "SetupTests", "SaveEx5aKrfThenExit") = 0, output)
         Assert.Equal("62,3", File.ReadAllText(Path.Combine(dir, "Typedata")))
+        Assert.Equal("30,1,3,1", File.ReadAllText(Path.Combine(dir, "Paramdata")))
         Ui.Run(Sub()
                    Dim f = Ui.Start(dir)
                    Assert.Equal("EX5A/500", f.Setup_List2.Text)
@@ -24,6 +27,7 @@ Public Class SetupTests
         Dim raised As String = ""
         f.EvEventMode = True
         AddHandler f.EvLaserGasChange, Sub(laser, gas) raised = laser & "," & gas
+        f.Menu45_Never.PerformClick()
         f.Menu40_Setup.PerformClick()
         f.Setup_List1.SelectedIndex = 3
         Choose("EX5A/500")
