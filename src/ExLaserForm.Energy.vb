@@ -178,9 +178,8 @@ Partial Public Class ExLaserForm
         Calib_Text1_3.Text = EnergySet(3) * Acal + Bcal
 
 
-        ' Style 4 is Yes/No. Setting ParamdataNum to 6 makes FilesWrite keep writing the factor
-        ' and offset too.
-        If (MsgBox("Do you want to save parameters to the file?", 4, "Save to file")) = vbYes Then
+        ' Setting ParamdataNum to 6 makes FilesWrite keep writing the factor and offset too.
+        If (MsgBox("Do you want to save parameters to the file?", MsgBoxStyle.YesNo, "Save to file")) = vbYes Then
 
             ParamdataNum = 6
             My.Computer.FileSystem.WriteAllText("Paramdata", CStr(TempSet) & "," & CStr(InterState) & "," & CStr(EnergyMonitor) & "," & CStr(VoltsJoule) & "," & CStr(EcalFactor) & "," & CStr(EoffSet), False)
@@ -367,12 +366,12 @@ StopLaser:
 
     End Function
 
-    ' Copies listbox1 to listbox2 (names are misleading, individually listbox1 and listbox2 are meanlingless)
-    Public Sub CopyListBox(ByVal ListBox1 As ListBox, ByRef ListBox2 As ListBox)
-        ListBox2.Items.Clear()
-        ListBox2.Items.AddRange(ListBox1.Items)
+    ' Copies the items and the selection of SourceList to TargetList.
+    Public Sub CopyListBox(ByVal SourceList As ListBox, ByRef TargetList As ListBox)
+        TargetList.Items.Clear()
+        TargetList.Items.AddRange(SourceList.Items)
         ' Set after the items are copied so the index is valid; -1 leaves nothing selected.
-        ListBox2.SelectedIndex = ListBox1.SelectedIndex
+        TargetList.SelectedIndex = SourceList.SelectedIndex
     End Sub
 
     '*************************************************************************************************************************

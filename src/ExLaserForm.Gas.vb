@@ -184,18 +184,18 @@ Partial Public Class ExLaserForm
     Public Function GasAutoRefill(ByVal mNum As Integer) As Boolean
         MsgBox("THE MANUAL VALVE MUST BE OPEN FOR THIS OPERATION", MsgBoxStyle.Exclamation, "MANUAL VALVE WARNING")
         ' This exit comes before any button or timer is touched, so it returns False without going
-        ' through Line1.
+        ' through RestoreControls.
         If (MsgBox("IS A CYLINDER OF PREMIX GAS ATTACHED TO THE CORRECT LASER PORT, AND IS THE PREMIX LINE PUMPED OUT?", MsgBoxStyle.YesNo, "PREMIX GAS CYLINDER CHECK") = MsgBoxResult.No) Then Exit Function
         ' The fill and pump loops call Application.DoEvents, so these buttons stay disabled until
-        ' Line1 to keep their clicks from running mid-cycle.
+        ' RestoreControls to keep their clicks from running mid-cycle.
         Refil_Command3.Enabled = False          ' make sure laser is no longer charging
         Refil_Command2.Enabled = False          ' do not permit a temp increment change
         Refil_Command1.Enabled = False          ' do not to permit stop improve pump out time
         Refil_Command4.Enabled = False          ' make sure terminates correctly
         Refil_Command5.Enabled = False          ' disable Menu button
         Refil_Command7.Enabled = False          ' disable Single Command refill button
-        ' Timer1 is stopped while Timer3 runs. Every path after this point reaches Line1, which
-        ' swaps them back.
+        ' Timer1 is stopped while Timer3 runs. Every path after this point reaches
+        ' RestoreControls, which swaps them back.
         Timer1.Stop()                           ' no main screen updates, not enough time
         Timer3.Start()
         Refil_Option3.Select()                  ' select valve
@@ -203,19 +203,19 @@ Partial Public Class ExLaserForm
         Pressure = PressMes()
         If Pressure < 0 Then
             MsgBox(("PRESSURE IS LESS THAN ZERO, CANNOT PROCEED"), MsgBoxStyle.Exclamation, "SERVICE REQUIRED")
-            GoTo Line1
+            GoTo RestoreControls
         End If
 
         Refil_Text7.Show()
         Refil_Label4.Show()
         Refil_Shape1.Show()
         If (Pressure < PFill) Then
-            If (MsgBox("THERE MAY BE A PROBLEM, THE CHAMBER PRESSURE READS LESS THAN " & PFill & " TORR, DO YOU WISH TO PROCEDE?", MsgBoxStyle.YesNo, "CHAMBER PRESSURE LOW") = MsgBoxResult.No) Then GoTo Line1
+            If (MsgBox("THERE MAY BE A PROBLEM, THE CHAMBER PRESSURE READS LESS THAN " & PFill & " TORR, DO YOU WISH TO PROCEDE?", MsgBoxStyle.YesNo, "CHAMBER PRESSURE LOW") = MsgBoxResult.No) Then GoTo RestoreControls
             MsgBox("CHAMBER PRESSURE LOW, FILLING LASER TO " & PFill * 1.25 & " TORR, THEN BEGINNING PARTIAL GAS REPLACEMENT", MsgBoxStyle.Exclamation, "LOW PRESSURE")
             Refil_Text2.Text = ("POSSIBLE PROBLEM PLEASE WAIT")
             ' The recovery fill goes to 1.25 times PFill within 40 seconds, so PFill 40 gives 50
             ' torr.
-            If Not GasFill(PFill * 1.25, 5, 40) Then MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "INITIAL FILL ERROR") : GoTo Line1
+            If Not GasFill(PFill * 1.25, 5, 40) Then MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "INITIAL FILL ERROR") : GoTo RestoreControls
         End If
 
         FillPlus = 10                                  ' Initial test is 10 torr over
@@ -229,23 +229,23 @@ Partial Public Class ExLaserForm
                     Select Case GasPumpout(20, 3, TotalPumpTime)
                         Case 2, 3
                             MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "TOTAL PUMP OUT ERROR")
-                            GoTo Line1
+                            GoTo RestoreControls
                         Case 1
-                            If (MsgBox(LaserMsg, MsgBoxStyle.OkCancel, "SHORT PUMP OUT WARNING") = MsgBoxResult.Cancel) Then GoTo Line1
+                            If (MsgBox(LaserMsg, MsgBoxStyle.OkCancel, "SHORT PUMP OUT WARNING") = MsgBoxResult.Cancel) Then GoTo RestoreControls
                     End Select
                 Case Else
                     Select Case GasPumpout(20, 15, TotalPumpTime)
                         Case 2, 3
                             MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "TOTAL PUMP OUT ERROR")
-                            GoTo Line1
+                            GoTo RestoreControls
                         Case 1
-                            If (MsgBox(LaserMsg, MsgBoxStyle.OkCancel, "SHORT PUMP OUT WARNING") = MsgBoxResult.Cancel) Then GoTo Line1
+                            If (MsgBox(LaserMsg, MsgBoxStyle.OkCancel, "SHORT PUMP OUT WARNING") = MsgBoxResult.Cancel) Then GoTo RestoreControls
                     End Select
             End Select
 
             Refil_Text2.Text = ("TOTAL PUMP OUT OVER, REFILL LASER: " & i)
             Refil_Text2.BackColor = Color.Red
-            If Not GasFill(FillPress + FillPlus, 5, PartialPumpTime) Then MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "TOTAL GAS REFILL ERROR") : GoTo Line1
+            If Not GasFill(FillPress + FillPlus, 5, PartialPumpTime) Then MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "TOTAL GAS REFILL ERROR") : GoTo RestoreControls
             ' The pause and the discarded first reading let the pressure settle before it is
             ' measured.
             Waiting(1500)
@@ -265,7 +265,7 @@ Partial Public Class ExLaserForm
             ' The 3-second limit is shorter than the 5-second stall window, so only the time limit
             ' applies here. A top-up that misses its target in 3 seconds ends the refill with an
             ' error.
-            If Not GasFill(FillPress + FillPlus, 5, 3) Then MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "TOTAL GAS REFILL ERROR") : GoTo Line1
+            If Not GasFill(FillPress + FillPlus, 5, 3) Then MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "TOTAL GAS REFILL ERROR") : GoTo RestoreControls
             Waiting(1500)
             Pressure = PressMes()
             Pressure = PressMes()       ' second reading.
@@ -275,7 +275,7 @@ Partial Public Class ExLaserForm
 
 ' Every error and cancel after the buttons were disabled jumps here to restore buttons, displays
 ' and timers. The function returns False on both success and failure.
-Line1:
+RestoreControls:
         Refil_Command3.Enabled = True           ' turn Command4 "CHARGE" back ON 
         Refil_Command2.Enabled = True           ' allow temp up down Command2 GetFocus
         Refil_Command1.Enabled = True           ' turn Command1 "STOP" back ON
@@ -318,17 +318,17 @@ Line1:
         Pressure = PressMes()
         If (Pressure < 0) Then
             MsgBox("PRESSURE IS LESS THAN ZERO, CANNOT PROCEED", MsgBoxStyle.Exclamation, "SERVICE REQUIRED")
-            GoTo Line1
+            GoTo RestoreControls
         End If
 
         Refil_Text7.Show()
         Refil_Label4.Show()
         Refil_Shape1.Show()
         If (Pressure < PFill) Then
-            If (MsgBox("THERE MAY BE A PROBLEM, THE CHAMBER PRESSURE READS LESS THAN " & PFill & " TORR, DO YOU WISH TO PROCEDE?", MsgBoxStyle.YesNo, "CHAMBER PRESSURE LOW") = MsgBoxResult.No) Then GoTo Line1
+            If (MsgBox("THERE MAY BE A PROBLEM, THE CHAMBER PRESSURE READS LESS THAN " & PFill & " TORR, DO YOU WISH TO PROCEDE?", MsgBoxStyle.YesNo, "CHAMBER PRESSURE LOW") = MsgBoxResult.No) Then GoTo RestoreControls
             MsgBox("CHAMBER PRESSURE LOW, FILLING LASER TO " & PFill * 1.25 & " TORR, THEN BEGINNING PARTIAL GAS REPLACEMENT", MsgBoxStyle.Exclamation, "LOW PRESSURE")
             Refil_Text2.Text = "POSSIBLE PROBLEM PLEASE WAIT"
-            If Not GasFill(PFill * 1.25, 5, 40) Then MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "INITIAL FILL ERROR") : GoTo Line1
+            If Not GasFill(PFill * 1.25, 5, 40) Then MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "INITIAL FILL ERROR") : GoTo RestoreControls
         End If
 
         FillPlus = 10    ' Initial test is 10 torr over
@@ -342,23 +342,23 @@ Line1:
                     Select Case GasPumpout(PFill, 3, PartialPumpTime)
                         Case 2, 3
                             MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "PARTIAL PUMP OUT ERROR")
-                            GoTo Line1
+                            GoTo RestoreControls
                         Case 1
-                            If (MsgBox(LaserMsg, MsgBoxStyle.OkCancel, "SHORT PUMP OUT WARNING") = MsgBoxResult.Cancel) Then GoTo Line1
+                            If (MsgBox(LaserMsg, MsgBoxStyle.OkCancel, "SHORT PUMP OUT WARNING") = MsgBoxResult.Cancel) Then GoTo RestoreControls
                     End Select
                 Case Else
                     Select Case GasPumpout(PFill, 15, PartialPumpTime)
                         Case 2, 3
                             MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "PARTIAL PUMP OUT ERROR")
-                            GoTo Line1
+                            GoTo RestoreControls
                         Case 1
-                            If (MsgBox(LaserMsg, MsgBoxStyle.OkCancel, "SHORT PUMP OUT WARNING") = MsgBoxResult.Cancel) Then GoTo Line1
+                            If (MsgBox(LaserMsg, MsgBoxStyle.OkCancel, "SHORT PUMP OUT WARNING") = MsgBoxResult.Cancel) Then GoTo RestoreControls
                     End Select
             End Select
 
             Refil_Text2.Text = ("PARTIAL PUMP OUT OVER, REFILL LASER.")
             Refil_Text2.BackColor = Color.Red
-            If Not GasFill(FillPress + FillPlus, 5, PartialPumpTime) Then MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "PARTIAL GAS REFILL ERROR") : GoTo Line1
+            If Not GasFill(FillPress + FillPlus, 5, PartialPumpTime) Then MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "PARTIAL GAS REFILL ERROR") : GoTo RestoreControls
             Waiting(1500)
             Pressure = PressMes()
             Pressure = PressMes()                                   ' second reading.
@@ -374,7 +374,7 @@ Line1:
                 FillPlus = 10
             End If
 
-            If Not GasFill(FillPress + FillPlus, 5, 3) Then MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "PARTIAL GAS REFILL ERROR") : GoTo Line1
+            If Not GasFill(FillPress + FillPlus, 5, 3) Then MsgBox(LaserMsg, MsgBoxStyle.Exclamation, "PARTIAL GAS REFILL ERROR") : GoTo RestoreControls
             Waiting(1500)
             Pressure = PressMes()
             Pressure = PressMes()                                       ' second reading.
@@ -382,7 +382,7 @@ Line1:
         Refil_Text2.Text = ("PARTIAL GAS REPLACEMENT COMPLETE")
         Refil_Text2.BackColor = Color.Cyan
 
-Line1:
+RestoreControls:
         Refil_Command3.Enabled = True           ' turn Command4 "CHARGE" back ON 
         Refil_Command2.Enabled = True           ' allow temp up down Command2 GetFocus
         Refil_Command1.Enabled = True           ' turn Command1 "STOP" back ON

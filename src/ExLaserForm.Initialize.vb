@@ -161,7 +161,6 @@ Partial Public Class ExLaserForm
     ''' ArF stays at index 1 and KrF at index 2.
     ''' </summary>
     Public Sub InitializeGasList(ByVal m_LaserTypeFlag As Integer, ByRef m_GasFlag As Integer, ByRef m_GasList As ListBox)
-        Dim X As Integer
         m_GasList.Items.Clear()
         Select Case m_LaserTypeFlag
             Case 44, 45
@@ -450,7 +449,6 @@ Partial Public Class ExLaserForm
     ''' with every step button disabled and the full refill option checked.
     ''' </summary>
     Public Sub InitializeRefill()
-        Dim X As Integer
 
         ' Times are in seconds. Types not listed get the defaults of 90 for the partial pump and
         ' 360 for the total pump.

@@ -17,8 +17,7 @@ Partial Public Class ExLaserForm
 	''' Otherwise MotorVR is a speed level from 0 to 3.
 	''' </summary>
 	Public Sub MotorVStart(ByVal MotorVR As Single)
-		Dim i As Single, k As Single
-		Dim m_errorCode As ErrorCode
+		Dim i As Single
 		If TM_Sys Then
 			'Motor Voltage selection
 			If MotorVR = 0 Then
@@ -129,10 +128,10 @@ Partial Public Class ExLaserForm
 			Else
 				pDest = g.GetHdc()
 				pSrc = myGraphics.GetHdc()
-				' 13369376 is the GDI SRCCOPY raster code. Copying from x=1 to x=0 over Width-1
+				' ShowMode is the GDI SRCCOPY raster code. Copying from x=1 to x=0 over Width-1
 				' columns scrolls the trace left by one pixel, and the next line redraws only the
 				' freed right edge.
-				BitBlt(pDest, 0, 0, Width - 1, Height, pSrc, 1, 0, 13369376)
+				BitBlt(pDest, 0, 0, Width - 1, Height, pSrc, 1, 0, ShowMode)
 				g.ReleaseHdc(pDest)
 				myGraphics.ReleaseHdc(pSrc)
 				g.DrawLine(Pens.LimeGreen, Width - 3, pi, Width - 2, i)
@@ -160,7 +159,7 @@ Partial Public Class ExLaserForm
 		pSrc = g.GetHdc()
 		' The copy shifts the captured image one pixel left. The rightmost column keeps the new
 		' bitmap's initial contents.
-		BitBlt(pSrc, 0, 0, bmpSize.Width - 1, bmpSize.Height, pDest, 1, 0, 13369376)
+		BitBlt(pSrc, 0, 0, bmpSize.Width - 1, bmpSize.Height, pDest, 1, 0, ShowMode)
 		myGraphics.ReleaseHdc(pDest)
 		g.ReleaseHdc(pSrc)
 		g.Dispose()
@@ -178,7 +177,7 @@ Partial Public Class ExLaserForm
 		g = Graphics.FromImage(dImage)
 		pDest = gSys.GetHdc()
 		pSrc = g.GetHdc()
-		BitBlt(pSrc, 0, 0, bmpSize.Width - 1, bmpSize.Height, pDest, 1, 0, 13369376)
+		BitBlt(pSrc, 0, 0, bmpSize.Width - 1, bmpSize.Height, pDest, 1, 0, ShowMode)
 		gSys.ReleaseHdc(pDest)
 		g.ReleaseHdc(pSrc)
 		gSys.Dispose()
@@ -197,7 +196,7 @@ Partial Public Class ExLaserForm
 		g = Graphics.FromImage(myImage)
 		pDest = gPic.GetHdc()
 		pSrc = g.GetHdc()
-		BitBlt(pSrc, 0, 0, bmpSize.Width - 1, bmpSize.Height, pDest, 1, 0, 13369376)
+		BitBlt(pSrc, 0, 0, bmpSize.Width - 1, bmpSize.Height, pDest, 1, 0, ShowMode)
 		gPic.ReleaseHdc(pDest)
 		g.ReleaseHdc(pSrc)
 		gPic.Dispose()
@@ -220,10 +219,10 @@ Partial Public Class ExLaserForm
 		io.Invalidate()
 		' The hex text box holds the port's current output byte, so one bit can change without
 		' reading the hardware. Example: port 05, BitNum 1, BitValue 1 gives 07.
-		port = Int32.Parse(m_portHex(pb.PortNum - 0).Text, System.Globalization.NumberStyles.AllowHexSpecifier)
+		port = Int32.Parse(m_portHex(pb.PortNum).Text, System.Globalization.NumberStyles.AllowHexSpecifier)
 		port = port And Not (1 << pb.BitNum)
 		port = port Or (pb.BitValue << pb.BitNum)
-		m_portHex(pb.PortNum - 0).Text = port.ToString("X2")
+		m_portHex(pb.PortNum).Text = port.ToString("X2")
 		dio = InstantDoCtrl1.Write(pb.PortNum, CByte(port))
 		If dio <> ErrorCode.Success Then
 			HandleError(dio)
@@ -765,7 +764,6 @@ Partial Public Class ExLaserForm
 	End Function
 
 	Public Function StartEventCounter() As Boolean
-		Dim tm As DateTime
 		Try
 			EventCounterCtrl1.Enabled = True
 

@@ -18,7 +18,7 @@ Partial Public Class ExLaserForm
     End Function
 
     '===================================================================================
-    '   File menu: the jobs of the ADVANCED, REFILL and EXIT buttons of the main screen.
+    '   File menu: the same actions as the ADVANCED, REFILL and EXIT buttons of the main screen.
     '===================================================================================
     Private Sub Menu11_Advance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu11_Advance.Click
         Main_Cmd8Advan_Click(sender, e)

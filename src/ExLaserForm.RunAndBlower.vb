@@ -483,7 +483,7 @@ Partial Public Class ExLaserForm
         End Select
         Main_ProgressBar8.Value = m_Mode
         ' update ui controls
-        m_portHex(0).Text = CStr(temp.ToString("X2"))
+        m_portHex(0).Text = temp.ToString("X2")
         For j = 0 To 7
             ' Each bit's value (0 or 1) selects its image.
             m_pictrueBox(0, j).Image = imageList1.Images((temp >> j) And 1)
@@ -743,7 +743,7 @@ Partial Public Class ExLaserForm
         End If
 
         ' update ui controls
-        m_portHex(0).Text = CStr(temp.ToString("X2"))
+        m_portHex(0).Text = temp.ToString("X2")
         m_pictrueBox(0, 2).Image = imageList1.Images(MotorOnState)
         m_pictrueBox(0, 2).Invalidate()
 

@@ -20,14 +20,14 @@ Partial Public Class ExLaserForm
             If IsNumeric(Temp) Then
                 i = CInt(Temp)
                 If i < 24 Or i > 38 Then
-                    MsgBox("YOU MUST ENTER A VALID TEMPERATURE VALUE", 0, "INPUT ERROR")
+                    MsgBox("YOU MUST ENTER A VALID TEMPERATURE VALUE", MsgBoxStyle.OkOnly, "INPUT ERROR")
                 Else
                     Exit Do
                 End If
             ElseIf Temp = "" Then
                 Exit Sub
             Else
-                MsgBox("YOU MUST ENTER A VALID TEMPERATURE VALUE", 0, "INPUT ERROR")
+                MsgBox("YOU MUST ENTER A VALID TEMPERATURE VALUE", MsgBoxStyle.OkOnly, "INPUT ERROR")
             End If
         Loop
 
@@ -478,7 +478,7 @@ Partial Public Class ExLaserForm
             If XOldValue * Xstep >= Xpixels Then
                 Using g As Graphics = PictureEV.CreateGraphics
                     hBmp = CLng(g.GetHdc)
-                    ii = BitBlt(CType(hBmp, IntPtr), 0, 0, CInt(Xpixels), CInt(Ypixels), CType(hBmp, IntPtr), 1, 0, CType(ShowMode, Integer))
+                    ii = BitBlt(CType(hBmp, IntPtr), 0, 0, CInt(Xpixels), CInt(Ypixels), CType(hBmp, IntPtr), 1, 0, ShowMode)
                     g.ReleaseHdc()
                 End Using
                 DataDisplay(E1, VoltSet, Xpixels - 1)

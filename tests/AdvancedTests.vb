@@ -1,4 +1,4 @@
-' Advanced screen, part 1: tests, enable, heater or thyratron, fans, blower tests, units, navigation.
+' Advanced screen: tests, enable, heater or thyratron, fans, blower tests, units, navigation.
 Public Class AdvancedTests
     Friend Shared Function Port(ByVal n As Integer) As Integer
         Return Convert.ToInt32(CType(Ui.Field("m_portHex"), Label())(n).Text, 16)

@@ -1,4 +1,4 @@
-' Advanced screen, part 2: valves and gas handling on port 1.
+' Advanced screen: valves and gas handling on port 1.
 Public Class ValveTests
     Private Shared Function Valves() As Integer
         Return AdvancedTests.Port(1) And &H1F
